@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnIETitle As System.Windows.Forms.Button
+    Friend WithEvents lblIETitle As System.Windows.Forms.Label
+    Friend WithEvents txtIETitle As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents toolHowTo_VSP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlHowto_VSP As System.Windows.Forms.Panel
+    Friend WithEvents btnVSP_Image5 As System.Windows.Forms.Button
+    Friend WithEvents btnVSP_Image4 As System.Windows.Forms.Button
+    Friend WithEvents btnVSP_Image3 As System.Windows.Forms.Button
+    Friend WithEvents btnVSP_Image2 As System.Windows.Forms.Button
+    Friend WithEvents btnVSP_Image1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnVSP_Image6 As System.Windows.Forms.Button
+    Friend WithEvents btnVSP_Image7 As System.Windows.Forms.Button
+    Friend WithEvents StripStatus As System.Windows.Forms.StatusStrip
+    Friend WithEvents Status As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents toolHowto_SM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlNewSM As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnSM_Image2 As System.Windows.Forms.Button
+    Friend WithEvents btnSM_Image1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents picIntroGlobe As System.Windows.Forms.PictureBox
+    Friend WithEvents boxAdminLogon As System.Windows.Forms.CheckBox
+    Friend WithEvents btnDWMDone As System.Windows.Forms.Button
+    Friend WithEvents grpDesktopIconSize As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDesktopIcon As System.Windows.Forms.Button
+    Friend WithEvents lblDesktopIcon As System.Windows.Forms.Label
+    Friend WithEvents txtDesktopIcon As System.Windows.Forms.TextBox
+    Friend WithEvents btnRestartExplorer As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblVistaMayFreeze As System.Windows.Forms.Label
+    Friend WithEvents btnDesktopXP As System.Windows.Forms.Button
+    Friend WithEvents grpRegOrgName As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRegName As System.Windows.Forms.Button
+    Friend WithEvents txtOrgName As System.Windows.Forms.TextBox
+    Friend WithEvents txtRegName As System.Windows.Forms.TextBox
+    Friend WithEvents btnOrgName As System.Windows.Forms.Button
+    Friend WithEvents lblRegName As System.Windows.Forms.Label
+    Friend WithEvents lblOrgName As System.Windows.Forms.Label
+    Friend WithEvents lblRegOrgName As System.Windows.Forms.Label
+    Friend WithEvents lblIntro As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents toolDrarodexHome As System.Windows.Forms.ToolStripButton
+    Friend WithEvents boxShortcutText As System.Windows.Forms.CheckBox
+End Class
