@@ -160,7 +160,7 @@ Partial Public Class frmMain
     Private Sub grpAddNewShortcuts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpAddNewShortcuts.MouseHover
         StatusBar("Add shortcuts to programs that are otherwise hard to find")
     End Sub
-    Private Sub lblAddShortcuts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblAddShortcuts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAddShortcuts.MouseHover
         StatusBar("Add shortcuts to programs that are otherwise hard to find")
     End Sub
 

@@ -99,9 +99,10 @@ Module modFormLoad
             frmMain.mnuToolsDebug.Visible = True
             frmMain.mnuToolsLeave.Visible = True
         End If
-        ' FirstRun is set to "1" straight after, so the form is disabled on the first run only.
+        ' FirstRun is set to "1" straight after, so the introduction is shown on the first run only.
         If FindValue("SOFTWARE\JalteTec", "FirstRun") = 0 Then
-            frmMain.Enabled = False 'Want the message box to go first
+            frmIntro.Show()
+            frmMain.Enabled = False 'Want the introduction to go first; closing it enables the form
             CreateValue("SOFTWARE\JalteTec", "FirstRun", "1")
         End If
         ' DWM boxes are only ever checked here, never cleared, so a value other than 1 keeps the
