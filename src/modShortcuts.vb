@@ -21,7 +21,7 @@ Module modShortcuts
         If frmMain.ChooseProgram.CheckedItems.Count <> 0 Then
             ' This text is the prompt shown before a location is picked, so matching it means
             ' no choice was made.
-            If frmMain.ChooseLocation.Text <> "Select Shortcut Location" Then
+            If frmMain.ChooseLocation.Text <> "Choose location" Then
                 Dim strLocation As String
                 Dim strCheckedMsg As String = ""
                 For I As Integer = 0 To frmMain.ChooseProgram.CheckedItems.Count - 1
