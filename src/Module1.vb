@@ -109,8 +109,8 @@ Module Module1
             End If
         End If
 
-        ' AnimationsShiftKey follows boxShiftDWM; the load code only clears this box when the
-        ' stored value is 0.
+        ' AnimationsShiftKey follows boxShiftDWM; the load code checks this box when the stored
+        ' value is 1.
         If frmMain.boxShiftDWM.Enabled = True Then
             If frmMain.boxShiftDWM.Checked = True Then
                 Try

@@ -119,9 +119,8 @@ Module modFormLoad
         If FindValue("SOFTWARE\Microsoft\DWM", "Animations") = 1 Then
             frmMain.boxMinMaxEffect.Checked = True
         End If
-        ' This one works the other way: only a stored 0 clears the box.
-        If FindValue("SOFTWARE\Microsoft\DWM", "AnimationsShiftKey") = 0 Then
-            frmMain.boxShiftDWM.Checked = False
+        If FindValue("SOFTWARE\Microsoft\DWM", "AnimationsShiftKey") = 1 Then
+            frmMain.boxShiftDWM.Checked = True
         End If
         If FindValue("SOFTWARE\Microsoft\DWM", "EnableMachineCheck") = 1 Then
             frmMain.boxUnsupportdCards.Checked = True
