@@ -47,6 +47,13 @@ Module Desktop
         Return main
     End Function
 
+    ''' <summary>An idle process that the program sees under the given name, as it sees a Windows one.</summary>
+    Function StartIdle(ByVal name As String) As Process
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        IO.File.Copy("/bin/sleep", file, True)
+        Return Process.Start(file, "600")
+    End Function
+
     ''' <summary>A click of the mouse, for controls that have no PerformClick.</summary>
     Sub Click(ByVal target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})

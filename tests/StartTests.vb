@@ -7,7 +7,7 @@ Public Class StartTests
                 Dim main = StartMain()
                 Assert.Equal(HKLM(CurrentVersion).GetValue("RegisteredOwner"), main.txtRegName.Text)
                 Assert.Equal(HKLM(CurrentVersion).GetValue("RegisteredOrganization"), main.txtOrgName.Text)
-                Assert.Equal(HKCU("Control Panel\Desktop\WindowMetrics").GetValue("Shell Icon Size").ToString(), main.txtSMIcon.Text)
+                Assert.Equal(HKCU("Control Panel\Desktop\WindowMetrics\").GetValue("Shell Icon Size").ToString(), main.txtSMIcon.Text)
                 Assert.Equal(HKCU("Software\Microsoft\Windows\Shell\Bags\1\Desktop").GetValue("IconSize").ToString(), main.txtDesktopIcon.Text)
                 Assert.True(main.toolDWM.Enabled)
                 Assert.True(main.pnlIntro.Visible)
