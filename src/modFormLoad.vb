@@ -101,8 +101,8 @@ Module modFormLoad
         End If
         ' FirstRun is set to "1" straight after, so the introduction is shown on the first run only.
         If FindValue("SOFTWARE\JalteTec", "FirstRun") = 0 Then
-            frmIntro.Show()
-            frmMain.Enabled = False 'Want the introduction to go first; closing it enables the form
+            frmMain.Enabled = False 'Want the introduction to go first, as a message box does; closing it enables the form
+            frmIntro.ShowDialog()
             CreateValue("SOFTWARE\JalteTec", "FirstRun", "1")
         End If
         ' DWM boxes are only ever checked here, never cleared, so a value other than 1 keeps the

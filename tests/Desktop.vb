@@ -4,7 +4,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Runs the program's code as the desktop runs it: on a thread of its own, so the default form
-''' instances are new, with every message box that the code opens answered and its caption kept.
+''' instances are new, with every message box or other modal window that the code opens answered
+''' and its caption kept.
 ''' </summary>
 Module Desktop
     Public Messages As New List(Of String)
@@ -16,7 +17,7 @@ Module Desktop
                                                Dim timer As New Timer With {.Interval = 50}
                                                AddHandler timer.Tick, Sub()
                                                                           For Each f As Form In New ArrayList(Application.OpenForms)
-                                                                              If f.GetType().Name = "MessageBoxForm" Then
+                                                                              If f.Modal Then
                                                                                   Messages.Add(f.Text)
                                                                                   f.DialogResult = answer
                                                                               End If
@@ -57,6 +58,11 @@ Module Desktop
     ''' <summary>A click of the mouse, for controls that have no PerformClick.</summary>
     Sub Click(ByVal target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The mouse resting on a control.</summary>
+    Sub Hover(ByVal target As Control)
+        GetType(Control).GetMethod("OnMouseHover", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
     End Sub
 
     Function HKLM(ByVal key As String) As RegistryKey

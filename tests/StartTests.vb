@@ -21,12 +21,9 @@ Public Class StartTests
                 HKLM("SOFTWARE\JalteTec").DeleteValue("FirstRun", False)
                 Dim main = VistaTweakPRO.My.MyProject.Forms.frmMain
                 main.Show()
-                Dim intro = VistaTweakPRO.My.MyProject.Forms.frmIntro
-                Assert.True(intro.Visible)
-                Assert.False(main.Enabled)
-                Assert.Equal(1, HKLM("SOFTWARE\JalteTec").GetValue("FirstRun"))
-                intro.Button1.PerformClick()
+                Assert.Equal({"Introduction to VistaTweakPRO"}, Messages)
                 Assert.True(main.Enabled)
+                Assert.Equal(1, HKLM("SOFTWARE\JalteTec").GetValue("FirstRun"))
             End Sub)
     End Sub
 
