@@ -40,10 +40,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnSMIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMIcon.Click
-        ' When the Debug value under the program's own key equals 1, any text is written without
-        ' the size check. Outside debug mode this handler shows no status text after a successful
-        ' write.
-        If FindValue("SOFTWARE\JalteTec", "Debug") = 1 Then
+        ' When the AdvancedOptions value under the program's own key equals 1, any text is written
+        ' without the size check. Outside advanced options mode this handler shows no status text
+        ' after a successful write.
+        If FindValue("SOFTWARE\JalteTec", "AdvancedOptions") = 1 Then
             CreateValueCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size", Trim(txtSMIcon.Text))
             StatusBar("You have to restart explorer for changes to take effect")
         Else
@@ -59,9 +59,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnDesktopIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopIcon.Click
-        ' Same debug bypass as the Start Menu size. The trimmed text goes straight to IconSize
-        ' under Bags\1\Desktop.
-        If FindValue("SOFTWARE\JalteTec", "Debug") = 1 Then
+        ' Same advanced options bypass as the Start Menu size. The trimmed text goes straight to
+        ' IconSize under Bags\1\Desktop.
+        If FindValue("SOFTWARE\JalteTec", "AdvancedOptions") = 1 Then
             CreateValueCurrentUser("Software\Microsoft\Windows\Shell\Bags\1\Desktop", "IconSize", Trim(txtDesktopIcon.Text))
             StatusBar("You have to restart explorer for changes to take effect")
         Else

@@ -47,30 +47,40 @@ Public Class MiscTweakTests
     End Sub
 
     <Fact>
-    Public Sub SizeOutsideTheListIsRefusedUnlessDebugIsSet()
+    Public Sub SizeOutsideTheListIsWrittenOnlyWithAdvancedOptions()
         Try
             Run(Sub()
-                    HKCU(WindowMetrics).SetValue("Shell Icon Size", "32")
-                    HKCU(Desktop).SetValue("IconSize", "32")
+                    HKLM("SOFTWARE\JalteTec").SetValue("AdvancedOptions", 1)
                     Dim main = StartMain()
                     main.toolTweak.PerformClick()
                     main.txtSMIcon.Text = "50"
                     main.btnSMIcon.PerformClick()
                     main.txtDesktopIcon.Text = "50"
                     main.btnDesktopIcon.PerformClick()
-                    Assert.Equal(2, Messages.Count)
-                    Assert.Equal("32", HKCU(WindowMetrics).GetValue("Shell Icon Size"))
-                    Assert.Equal("32", HKCU(Desktop).GetValue("IconSize"))
-
-                    HKLM("SOFTWARE\JalteTec").SetValue("Debug", 1)
-                    main.btnSMIcon.PerformClick()
-                    main.btnDesktopIcon.PerformClick()
+                    Assert.Equal({"Running Advanced Options version"}, Messages)
                     Assert.Equal("50", HKCU(WindowMetrics).GetValue("Shell Icon Size"))
                     Assert.Equal("50", HKCU(Desktop).GetValue("IconSize"))
+
+                    main.mnuToolsLeave.PerformClick()
+                    main.btnSMIcon.PerformClick()
+                    main.btnDesktopIcon.PerformClick()
+                    Assert.Equal(3, Messages.Count)
                 End Sub)
         Finally
-            HKLM("SOFTWARE\JalteTec").DeleteValue("Debug", False)
+            HKLM("SOFTWARE\JalteTec").DeleteValue("AdvancedOptions", False)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub HoverShowsHelpInTheStatusBarAndThePageBlanksIt()
+        Run(Sub()
+                Dim main = StartMain()
+                main.toolTweak.PerformClick()
+                Hover(main.lblAddShortcuts)
+                Assert.Equal("Add shortcuts to programs that are otherwise hard to find", main.Status.Text)
+                Hover(main.pnlMiscTweaks)
+                Assert.Equal(" ", main.Status.Text)
+            End Sub)
     End Sub
 
     <Fact>
