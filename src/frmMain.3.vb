@@ -343,6 +343,7 @@ Partial Public Class frmMain
                 ' writing; without it SetValue throws as well.
                 Key2 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True)
                 Key2.SetValue("link", New Byte() {&H0, &H0, &H0, &H0}, Microsoft.Win32.RegistryValueKind.Binary)
+                Key2.Close()
             Catch
                 MsgBox("Could not edit reg key LocalMachine\Software\Micrsoft\CurrentVersion\Explorer\""link""")
             End Try
@@ -354,6 +355,7 @@ Partial Public Class frmMain
                 Dim Key As Microsoft.Win32.RegistryKey
                 Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True)
                 Key.SetValue("link", New Byte() {&H17, &H0, &H0, &H0}, Microsoft.Win32.RegistryValueKind.Binary)
+                Key.Close()
             Catch
                 MsgBox("Could not edit reg key LocalMachine\Software\Micrsoft\CurrentVersion\Explorer\""link""")
             End Try

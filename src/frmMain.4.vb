@@ -15,6 +15,7 @@ Partial Public Class frmMain
             Dim regtweaks As RegistryKey
             regtweaks = Registry.ClassesRoot.OpenSubKey("lnkfile", True)
             regtweaks.SetValue("IsShortcut", "", RegistryValueKind.String)
+            regtweaks.Close()
             StatusBar("The shortcut arrow has been re-added to shortcuts")
         End If
 
@@ -44,14 +45,14 @@ Partial Public Class frmMain
         ' without the size check. Outside advanced options mode this handler shows no status text
         ' after a successful write.
         If FindValue("SOFTWARE\JalteTec", "AdvancedOptions") = 1 Then
-            CreateValueCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size", Trim(txtSMIcon.Text))
+            CreateValueStringCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size", Trim(txtSMIcon.Text))
             StatusBar("You have to restart explorer for changes to take effect")
         Else
             ' The accepted sizes are 16, 32, 48, 64, 72, 80, 96, 112 and 128. The check compares
             ' the raw text, so " 32" with a space is rejected here, even though Trim would strip
             ' the space before writing.
             If txtSMIcon.Text = "128" Or txtSMIcon.Text = "112" Or txtSMIcon.Text = "96" Or txtSMIcon.Text = "80" Or txtSMIcon.Text = "72" Or txtSMIcon.Text = "64" Or txtSMIcon.Text = "48" Or txtSMIcon.Text = "32" Or txtSMIcon.Text = "16" Then
-                CreateValueCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size", Trim(txtSMIcon.Text))
+                CreateValueStringCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size", Trim(txtSMIcon.Text))
             Else
                 MsgBox("Please enter one of the following numbers: 16, 32, 48, 64, 80, 96, 112, or 128")
             End If
@@ -60,7 +61,7 @@ Partial Public Class frmMain
 
     Private Sub btnDesktopIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesktopIcon.Click
         ' Same advanced options bypass as the Start Menu size. The trimmed text goes straight to
-        ' IconSize under Bags\1\Desktop.
+        ' IconSize under Bags\1\Desktop as a DWORD, so it must still be a number.
         If FindValue("SOFTWARE\JalteTec", "AdvancedOptions") = 1 Then
             CreateValueCurrentUser("Software\Microsoft\Windows\Shell\Bags\1\Desktop", "IconSize", Trim(txtDesktopIcon.Text))
             StatusBar("You have to restart explorer for changes to take effect")
@@ -69,6 +70,7 @@ Partial Public Class frmMain
                 Dim regtweaks As RegistryKey
                 regtweaks = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\Shell\Bags\1\Desktop", True)
                 CreateValueCurrentUser("Software\Microsoft\Windows\Shell\Bags\1\Desktop", "IconSize", Trim(txtDesktopIcon.Text))
+                regtweaks.Close()
                 StatusBar("You have to restart explorer for changes to take effect")
             Else
                 MsgBox("Please enter one of the following numbers: 16, 32, 48, 64, 80, 96, 112, or 128")
@@ -307,7 +309,8 @@ Partial Public Class frmMain
 
     End Sub
     ''' <summary>
-    ''' Unchecking glass disables every dependent DWM option. Checking it re-enables them all.
+    ''' Unchecking glass disables every dependent DWM option. Checking it re-enables them, the
+    ''' slow-motion option only while the min/max effect is checked.
     ''' </summary>
     Private Sub boxAreoGlass_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles boxAreoGlass.Click
         If boxAreoGlass.Checked = False Then
@@ -321,13 +324,13 @@ Partial Public Class frmMain
             boxChangedButtons.Enabled = False
         Else
             boxMinMaxEffect.Enabled = True
-            ' boxShiftDWM is assigned twice in this branch and the later True wins. After glass is
-            ' checked, it ends up enabled whatever state boxMinMaxEffect is in.
+            ' boxShiftDWM is assigned twice in this branch and the later assignment wins. After glass
+            ' is checked, it is enabled only while boxMinMaxEffect is checked.
             boxShiftDWM.Enabled = False
             boxBlurringWindows.Enabled = True
             boxD3D.Enabled = True
             boxRemoveBorder.Enabled = True
-            boxShiftDWM.Enabled = True
+            boxShiftDWM.Enabled = boxMinMaxEffect.Checked
             boxUnsupportdCards.Enabled = True
             boxChangedButtons.Enabled = True
         End If
@@ -491,6 +494,7 @@ Partial Public Class frmMain
                 LogOff()
             Else
                 MessageBox.Show("No Changes have been made - you must log off and back on to reset DWM", "No Changes Made", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
+                Exit Sub
             End If
         Else
             Dim uxssInstances() As Process
@@ -500,7 +504,7 @@ Partial Public Class frmMain
                 inst.Kill()
             Next
         End If
-        ' DWM() runs on every path, including when the user declines to log off.
+        ' DWM() runs on every path except when the user declines to log off.
         DWM()
     End Sub
 

@@ -47,7 +47,9 @@ Module modFormLoad
                     NoEffects()
                 End If
             ElseIf FindValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion", "CurrentVersion") = "6.0" Then
-                MessageBox.Show("VistaTweakPRO detects you are running a version of Windows Vista not supported by this application. The tweaks may not be compatible with this version. Click OK to continue, or Cancel to stop" & vbCr & vbCr & "Check out www.updates.example for updates to see if this problem has been bypassed", "Unsupported Vista build", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+                If MessageBox.Show("VistaTweakPRO detects you are running a version of Windows Vista not supported by this application. The tweaks may not be compatible with this version. Click OK to continue, or Cancel to stop" & vbCr & vbCr & "Check out www.updates.example for updates to see if this problem has been bypassed", "Unsupported Vista build", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = DialogResult.Cancel Then
+                    End
+                End If
             Else
                 ' On this path the desktop icon group is hidden and the Start Menu icon group is
                 ' relabelled to edit desktop icons instead.
@@ -139,6 +141,7 @@ Module modFormLoad
         regVistaTweakPRO = Registry.CurrentUser
         regVistaTweakPRO = regVistaTweakPRO.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main")
         Dim IETitle As Object = regVistaTweakPRO.GetValue("Window Title")
+        regVistaTweakPRO.Close()
         frmMain.txtIETitle.Text = CType(IETitle, String)
         Try
             frmMain.txtSMIcon.Text = FindValueCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size")

@@ -69,6 +69,8 @@ Module modFunctions
         key_handle = Registry.LocalMachine
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         Dim newKey As RegistryKey = KeyRoot.CreateSubKey(ValueForValueName)
+        newKey.Close()
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -82,6 +84,7 @@ Module modFunctions
         key_handle = Registry.LocalMachine
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.String)
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -98,6 +101,7 @@ Module modFunctions
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.String)
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -115,6 +119,7 @@ Module modFunctions
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -128,6 +133,7 @@ Module modFunctions
         key_handle = Registry.ClassesRoot
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.SetValue(ValueForValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -142,7 +148,8 @@ Module modFunctions
         key_handle = Registry.CurrentUser
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.SetValue(ValueForValueName, ValueToPutInValueCreated, RegistryValueKind.String)
+        KeyRoot.SetValue(ValueForValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
+        KeyRoot.Close()
 
         Dim Result As Object
         Result = Nothing
@@ -162,6 +169,7 @@ Module modFunctions
 
         KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
         Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object
@@ -177,6 +185,7 @@ Module modFunctions
 
         KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
         Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object
@@ -192,6 +201,7 @@ Module modFunctions
 
         KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
         Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object
@@ -211,6 +221,7 @@ Module modFunctions
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object
@@ -226,6 +237,7 @@ Module modFunctions
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object
@@ -240,6 +252,7 @@ Module modFunctions
 
         KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
         KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot.Close()
 
 
         Dim Result As Object

@@ -17,6 +17,10 @@ Module modLogoff
     Public Function GetCurrentProcess() As IntPtr
     End Function
 
+    <DllImport("kernel32.dll", EntryPoint:="CloseHandle", ExactSpelling:=True, SetLastError:=True)>
+    Friend Function CloseHandle(ByVal h As IntPtr) As Boolean
+    End Function
+
     <DllImport("advapi32.dll", EntryPoint:="OpenProcessToken", SetLastError:=True)>
     Public Function OpenProcessToken(ByVal h As IntPtr, ByVal acc As Integer, ByRef phtok As IntPtr) As Boolean
     End Function
@@ -73,6 +77,7 @@ Module modLogoff
         ' False leaves the other privileges unchanged. The previous state is not requested, so
         ' its buffer is null and its length is 0.
         AdjustTokenPrivileges(hToken, False, TP, 0, IntPtr.Zero, IntPtr.Zero)
+        CloseHandle(hToken)
 
         ExitWindowsEx(flg, 0)
     End Sub

@@ -34,14 +34,15 @@ Public Class DWMTests
     End Sub
 
     <Fact>
-    Public Sub WithNoUxssAnsweredNoTheBoxesAreStillWritten()
+    Public Sub WithNoUxssAnsweredNoNothingIsWritten()
         Run(Sub()
+                Registry.LocalMachine.DeleteSubKeyTree(DWM, False)
                 Dim main = StartMain()
                 main.toolDWM.PerformClick()
                 Tick(main, False)
                 main.btnDWMDone.PerformClick()
                 Assert.Equal({"Log off?", "No Changes Made"}, Messages)
-                AssertWritten(main)
+                Assert.Empty(HKLM(DWM).GetValueNames())
             End Sub, DialogResult.No)
     End Sub
 
@@ -50,6 +51,7 @@ Public Class DWMTests
         Run(Sub()
                 Dim main = StartMain()
                 main.toolDWM.PerformClick()
+                main.boxMinMaxEffect.Checked = True
                 main.boxAreoGlass.Checked = True
                 Click(main.boxAreoGlass)
                 Assert.All(Values(main).Values.Where(Function(box) box IsNot main.boxAreoGlass), Sub(box) Assert.False(box.Enabled))

@@ -40,6 +40,8 @@ Public Class MiscTweakTests
                 main.txtDesktopIcon.Text = "64"
                 main.btnDesktopIcon.PerformClick()
                 Assert.Equal("64", HKCU(Desktop).GetValue("IconSize"))
+                Assert.Equal(RegistryValueKind.DWord, HKCU(Desktop).GetValueKind("IconSize"))
+                Assert.Equal(RegistryValueKind.String, HKCU(WindowMetrics).GetValueKind("Shell Icon Size"))
                 main.btnDesktopXP.PerformClick()
                 Assert.Equal("32", main.txtDesktopIcon.Text)
                 Assert.Equal("32", HKCU(Desktop).GetValue("IconSize"))
