@@ -57,7 +57,6 @@ Public Class DWMTests
                 Assert.All(Values(main).Values.Where(Function(box) box IsNot main.boxAreoGlass), Sub(box) Assert.False(box.Enabled))
                 Click(main.boxAreoGlass)
                 Assert.All(Values(main).Values, Sub(box) Assert.True(box.Enabled))
-                main.boxMinMaxEffect.Checked = True
                 Click(main.boxMinMaxEffect)
                 Assert.False(main.boxShiftDWM.Enabled)
             End Sub)
