@@ -1,4 +1,4 @@
-Module Module1
+Module modDWM
     ''' <summary>
     ''' Writes each DWM option whose checkbox is enabled: checked stores "1", unchecked stores "0".
     ''' A disabled checkbox skips its value entirely, so whatever the registry held stays. Nothing
