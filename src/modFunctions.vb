@@ -6,23 +6,23 @@ Imports Microsoft.Win32
 Module modFunctions
     ''' <summary>
     ''' Reads the binary "link" value under the current user's Explorer key and returns its
-    ''' bytes as decimal text joined with no separator. The value must exist, or FF is Nothing
-    ''' and FF.Length throws.
+    ''' bytes as decimal text joined with no separator. The value must exist, or LinkBytes is
+    ''' Nothing and LinkBytes.Length throws.
     ''' </summary>
     Function GetBinaryValue() As String
         Dim MyReg As RegistryKey
-        Dim FF() As Byte
+        Dim LinkBytes() As Byte
         Dim I As Integer
         Dim strBinary As String
 
         MyReg = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True)
-        FF = MyReg.GetValue("link")
+        LinkBytes = MyReg.GetValue("link")
         MyReg.Close()
 
         ' Each byte becomes its decimal digits, so bytes {1, 23, 4} give "1234". An empty
         ' array skips the loop, so the result is Nothing rather than "".
-        For I = 0 To FF.Length - 1
-            strBinary = strBinary & Convert.ToString(FF.GetValue(I))
+        For I = 0 To LinkBytes.Length - 1
+            strBinary = strBinary & Convert.ToString(LinkBytes(I))
         Next
         Return strBinary
     End Function
@@ -39,9 +39,7 @@ Module modFunctions
 
         ' With no return type and Option Strict Off the function returns Object, and this one
         ' always returns Nothing. The helpers below follow the same pattern.
-        Dim Result As Object
-        Result = Nothing
-        imgOpen = Result
+        Return Nothing
     End Function
     'Edits the text for thr status bar
     Function StatusBar(ByVal StatusText As String)
@@ -49,111 +47,95 @@ Module modFunctions
         ' changes.
         frmMain.Status.Text = StatusText
 
-        Dim Result As Object
-        Result = Nothing
-        StatusBar = Result
+        Return Nothing
     End Function
     'Used to change the statusbar to blank when the mouse is no longer hoving over a control
     Public Function StatusBarBlank()
 
         StatusBar(" ")
 
-        Dim Result As Object
-        Result = Nothing
-        StatusBarBlank = Result
+        Return Nothing
     End Function
     ' Makes a subkey
-    Function CreateSubKey(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function CreateSubKey(ByVal KeyLocation As String, ByVal SubKeyName As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.LocalMachine
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        Dim newKey As RegistryKey = KeyRoot.CreateSubKey(ValueForValueName)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        Dim newKey As RegistryKey = KeyRoot.CreateSubKey(SubKeyName)
         newKey.Close()
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateSubKey = Result
+        Return Nothing
     End Function
     ' Creates a Value for a ValueName
-    Function CreateValueString(ByVal KeyLocationForMakingKey As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
+    Function CreateValueString(ByVal KeyLocation As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
 
         key_handle = Registry.LocalMachine
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.String)
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateValueString = Result
+        Return Nothing
     End Function
     ''' <summary>
     ''' Same as CreateValueString but under HKEY_CURRENT_USER, so no elevation is needed for the
     ''' user's own keys.
     ''' </summary>
-    Function CreateValueStringCurrentUser(ByVal KeyLocationForMakingKey As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
+    Function CreateValueStringCurrentUser(ByVal KeyLocation As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.CurrentUser
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.String)
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateValueStringCurrentUser = Result
+        Return Nothing
     End Function
 
     ''' <summary>
     ''' Stores the string as a REG_DWORD. SetValue converts it to an Int32, so it must be
     ''' numeric text in that range, such as "1". Otherwise SetValue throws ArgumentException.
     ''' </summary>
-    Function CreateValue(ByVal KeyLocationForMakingKey As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
+    Function CreateValue(ByVal KeyLocation As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.LocalMachine
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
         KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateValue = Result
+        Return Nothing
     End Function
     ' Creates a Value for ValueName
-    Function CreateValueClassesRoot(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String, ByVal ValueToPutInValueCreated As String)
+    Function CreateValueClassesRoot(ByVal KeyLocation As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
 
         key_handle = Registry.ClassesRoot
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.SetValue(ValueForValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateValueClassesRoot = Result
+        Return Nothing
     End Function
 
     ' Create Value In It
-    Function CreateValueCurrentUser(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String, ByVal ValueToPutInValueCreated As String)
+    Function CreateValueCurrentUser(ByVal KeyLocation As String, ByVal ValueName As String, ByVal ValueToPutInValueCreated As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
 
         key_handle = Registry.CurrentUser
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.SetValue(ValueForValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        KeyRoot.SetValue(ValueName, ValueToPutInValueCreated, RegistryValueKind.DWord)
         KeyRoot.Close()
 
-        Dim Result As Object
-        Result = Nothing
-        CreateValueCurrentUser = Result
+        Return Nothing
     End Function
 
     ''' <summary>
@@ -161,52 +143,46 @@ Module modFunctions
     ''' exist. The returned object keeps the stored type: Integer for DWORD, String for REG_SZ,
     ''' Byte() for binary.
     ''' </summary>
-    Function FindValueCurrentUser(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function FindValueCurrentUser(ByVal KeyLocation As String, ByVal ValueName As String)
 
         Dim KeyRoot As RegistryKey
         KeyRoot = Registry.CurrentUser
 
 
-        KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
-        Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot = KeyRoot.OpenSubKey(KeyLocation)
+        Dim ValueFound As Object = KeyRoot.GetValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = ValueFound
-        FindValueCurrentUser = Result
+        Return ValueFound
     End Function
 
-    Function FindValueClassesRoot(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function FindValueClassesRoot(ByVal KeyLocation As String, ByVal ValueName As String)
 
         Dim KeyRoot As RegistryKey
         KeyRoot = Registry.ClassesRoot
 
 
-        KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
-        Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot = KeyRoot.OpenSubKey(KeyLocation)
+        Dim ValueFound As Object = KeyRoot.GetValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = ValueFound
-        FindValueClassesRoot = Result
+        Return ValueFound
     End Function
 
-    Function FindValue(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function FindValue(ByVal KeyLocation As String, ByVal ValueName As String)
 
         Dim KeyRoot As RegistryKey
         KeyRoot = Registry.LocalMachine
 
 
-        KeyRoot = KeyRoot.OpenSubKey(KeyLocationForMakingKey)
-        Dim ValueFound As Object = KeyRoot.GetValue(ValueForValueName)
+        KeyRoot = KeyRoot.OpenSubKey(KeyLocation)
+        Dim ValueFound As Object = KeyRoot.GetValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = ValueFound
-        FindValue = Result
+        Return ValueFound
     End Function
 
     ''' <summary>
@@ -214,61 +190,53 @@ Module modFunctions
     ''' callers must only delete values known to be present. The same holds for the two
     ''' functions below.
     ''' </summary>
-    Function DeleteValueClassesRoot(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function DeleteValueClassesRoot(ByVal KeyLocation As String, ByVal ValueName As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.ClassesRoot
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        KeyRoot.DeleteValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = Nothing
-        DeleteValueClassesRoot = Result
+        Return Nothing
     End Function
 
 
-    Function DeleteValueCurrentUser(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function DeleteValueCurrentUser(ByVal KeyLocation As String, ByVal ValueName As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.CurrentUser
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        KeyRoot.DeleteValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = Nothing
-        DeleteValueCurrentUser = Result
+        Return Nothing
     End Function
 
-    Function DeleteValue(ByVal KeyLocationForMakingKey As String, ByVal ValueForValueName As String)
+    Function DeleteValue(ByVal KeyLocation As String, ByVal ValueName As String)
         Dim key_handle As RegistryKey
         Dim KeyRoot As RegistryKey
         key_handle = Registry.LocalMachine
 
-        KeyRoot = key_handle.OpenSubKey(KeyLocationForMakingKey, True)
-        KeyRoot.DeleteValue(ValueForValueName)
+        KeyRoot = key_handle.OpenSubKey(KeyLocation, True)
+        KeyRoot.DeleteValue(ValueName)
         KeyRoot.Close()
 
 
-        Dim Result As Object
-        Result = Nothing
-        DeleteValue = Result
+        Return Nothing
     End Function
 
     ''' <summary>
     ''' Removes the HKLM key together with all of its subkeys and values. The key must exist or
     ''' DeleteSubKeyTree throws.
     ''' </summary>
-    Function DeleteKey(ByVal KeyLocationForMakingKey As String)
-        My.Computer.Registry.LocalMachine.DeleteSubKeyTree(KeyLocationForMakingKey)
-        Dim Result As Object
-        Result = Nothing
-        DeleteKey = Result
+    Function DeleteKey(ByVal KeyLocation As String)
+        My.Computer.Registry.LocalMachine.DeleteSubKeyTree(KeyLocation)
+        Return Nothing
     End Function
 
     ''' <summary>
@@ -344,8 +312,6 @@ Module modFunctions
 
 
 
-        Dim Result As Object
-        Result = Nothing
-        NoEffects = Result
+        Return Nothing
     End Function
 End Module
