@@ -13,13 +13,11 @@ Public Class frmAbout
     End Sub
 
     Private Sub lblLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblLink.Click
-        Dim server As System.Diagnostics.Process()
         ' A URL passed to Process.Start opens in the default browser.
         System.Diagnostics.Process.Start("http://www.tweakforum.example")
     End Sub
 
     Private Sub lblLink2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblLink2.Click
-        Dim server As System.Diagnostics.Process()
         System.Diagnostics.Process.Start("http://www.vendor-org.example/")
     End Sub
 

@@ -94,10 +94,9 @@ Partial Public Class frmMain
             CreateValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", "Administrator", "1")
         Else
             Dim response As Integer
-            ' 52 is vbYesNo (4) plus vbExclamation (48), and 6 is the vbYes return. Any answer
-            ' other than Yes falls to the branch that keeps the account visible.
-            response = MsgBox("WARNING: If you remove the Admin from the logon screen, you must have another user account made. If not, you will be unable to log in at all. Are you sure you want to continue?", 52, "Are you sure?")
-            If response = 6 Then
+            ' Any answer other than Yes falls to the branch that keeps the account visible.
+            response = MsgBox("WARNING: If you remove the Admin from the logon screen, you must have another user account made. If not, you will be unable to log in at all. Are you sure you want to continue?", vbYesNo + vbExclamation, "Are you sure?")
+            If response = vbYes Then
                 CreateValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", "Administrator", "0")
                 StatusBar("The Registered organization name has been updated")
             Else
@@ -242,7 +241,7 @@ Partial Public Class frmMain
         StatusBar("Sets icon size to 32, Windows XP's default.")
     End Sub
 
-    Private Sub grpSMSize_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpSMIconSize.MouseHover
+    Private Sub grpSMIconSize_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles grpSMIconSize.MouseHover
         StatusBar("Change the Start Menu's icon size")
     End Sub
 
@@ -319,14 +318,10 @@ Partial Public Class frmMain
             boxBlurringWindows.Enabled = False
             boxD3D.Enabled = False
             boxRemoveBorder.Enabled = False
-            boxShiftDWM.Enabled = False
             boxUnsupportdCards.Enabled = False
             boxChangedButtons.Enabled = False
         Else
             boxMinMaxEffect.Enabled = True
-            ' boxShiftDWM is assigned twice in this branch and the later assignment wins. After glass
-            ' is checked, it is enabled only while boxMinMaxEffect is checked.
-            boxShiftDWM.Enabled = False
             boxBlurringWindows.Enabled = True
             boxD3D.Enabled = True
             boxRemoveBorder.Enabled = True
@@ -372,17 +367,17 @@ Partial Public Class frmMain
 
         Catch
 
-            Dim DefaultDWMProcess As [String] = "uxss"
+            Dim DefaultDWMProcess As String = "uxss"
 
             Dim Processes As Process() = Process.GetProcessesByName(DefaultDWMProcess)
 
 
             If Processes.Length <= 0 Then
                 Dim response As Integer
-                ' vbYesNo returns 6 for Yes, and only Yes starts uxss.exe.
+                ' Only Yes starts uxss.exe.
                 response = MsgBox("UXSS.EXE is not running. Would you like to start it?", vbYesNo)
 
-                If response = 6 Then
+                If response = vbYes Then
                     Process.Start("uxss.exe")
                 End If
             End If
@@ -410,7 +405,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub lblHomeLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim myProcesses() As Process = Nothing
         Process.Start("http://www.jaltetec.org")
     End Sub
 
@@ -481,7 +475,7 @@ Partial Public Class frmMain
 
     Private Sub btnDWMDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDWMDone.Click
 
-        Dim DefaultDWMProcess As [String] = "uxss"
+        Dim DefaultDWMProcess As String = "uxss"
 
         Dim Processes As Process() = Process.GetProcessesByName(DefaultDWMProcess)
 
@@ -513,12 +507,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim myProcesses() As Process = Nothing
         Process.Start("http://www.jaltetec.org/forum/viewtopic.php?t=64354")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim myProcesses() As Process = Nothing
         Process.Start("http://www.jaltetec.org/forum/viewtopic.php?t=62321")
     End Sub
 

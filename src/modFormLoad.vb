@@ -142,7 +142,7 @@ Module modFormLoad
         regVistaTweakPRO = regVistaTweakPRO.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer\Main")
         Dim IETitle As Object = regVistaTweakPRO.GetValue("Window Title")
         regVistaTweakPRO.Close()
-        frmMain.txtIETitle.Text = CType(IETitle, String)
+        frmMain.txtIETitle.Text = IETitle
         Try
             frmMain.txtSMIcon.Text = FindValueCurrentUser("Control Panel\Desktop\WindowMetrics\", "Shell Icon Size")
         Catch
