@@ -44,7 +44,7 @@ Module modLogoff
     <StructLayout(LayoutKind.Sequential, Pack:=1)>
     Friend Structure Luid
         Public Count As Integer
-        Public a As Long
+        Public PrivilegeLuid As Long
         Public Attr As Integer
     End Structure
     Private Const SE_PRIVILEGE_ENABLED = &H2
@@ -68,11 +68,11 @@ Module modLogoff
         OpenProcessToken(hProcess, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, hToken)
 
         TP.Count = 1
-        TP.a = 0
+        TP.PrivilegeLuid = 0
         TP.Attr = SE_PRIVILEGE_ENABLED
 
         ' A null host name looks the privilege up on the local system.
-        LookupPrivilegeValue(vbNullString, SE_SHUTDOWN_NAME, TP.a)
+        LookupPrivilegeValue(vbNullString, SE_SHUTDOWN_NAME, TP.PrivilegeLuid)
 
         ' False leaves the other privileges unchanged. The previous state is not requested, so
         ' its buffer is null and its length is 0.

@@ -15,7 +15,7 @@ Module modShortcuts
         Dim strProgramFile As String
         Dim strIconPath As String
         Dim strFolderPart As String
-        Dim strArguments As String
+        Dim strProgramName As String
         Dim strShellName As String
 
         If frmMain.ChooseProgram.CheckedItems.Count <> 0 Then
@@ -26,7 +26,7 @@ Module modShortcuts
                 Dim strCheckedMsg As String = ""
                 For I As Integer = 0 To frmMain.ChooseProgram.CheckedItems.Count - 1
                     strCheckedMsg &= ("Checked Item " & (I + 1).ToString) & " = " & frmMain.ChooseProgram.CheckedItems(I).ToString & vbCrLf
-                    strArguments = frmMain.ChooseProgram.CheckedItems(I).ToString
+                    strProgramName = frmMain.ChooseProgram.CheckedItems(I).ToString
                     objShell = CreateObject("WScript.Shell")
                     strLocation = frmMain.ChooseLocation.SelectedItem.ToString
 
@@ -36,7 +36,7 @@ Module modShortcuts
                     ' For "Device Manager" in "Start Menu - Accessories\System Tools" this
                     ' gives "\Accessories\System Tools\Device Manager.lnk" under the All Users
                     ' Programs folder.
-                    strLnkFile = "\" & strFolderPart & strArguments & ".lnk"
+                    strLnkFile = "\" & strFolderPart & strProgramName & ".lnk"
 
                     Select Case strLocation
 
@@ -57,10 +57,10 @@ Module modShortcuts
 
                     ' The checked item text must match a case in strName exactly, because the
                     ' file name and then the icon are both derived from it.
-                    strProgramFile = strName(strArguments)
+                    strProgramFile = strName(strProgramName)
                     strIconPath = strIcon(strProgramFile)
                     objLnk = objShell.CreateShortcut(strTargetDir & strLnkFile)
-                    objLnk.Description = strArguments
+                    objLnk.Description = strProgramName
                     objLnk.IconLocation = strIconPath
                     Dim objEnv
                     objEnv = objShell.Environment("SYSTEM")
